@@ -46,4 +46,29 @@ Public Class MainFormTests
         Assert.False(about.Modal)
         Assert.True(form.Visible)
     End Sub
+
+    <Fact>
+    Public Sub BasicChordsLoadTheirMoviesIntoTheLargePlayer()
+        form.Button1.PerformClick()
+        AssertLargePlayerHas("\Resources\Basic\A chord.swf")
+        form.Button8.PerformClick()
+        AssertLargePlayerHas("\Resources\Basic\H chord.swf")
+    End Sub
+
+    <Fact>
+    Public Sub MinorsLoadTheirMoviesIntoTheLargePlayer()
+        form.TabControl1.SelectedTab = form.TabPage2
+        form.Button9.PerformClick()
+        AssertLargePlayerHas("\Resources\Minor\Am.swf")
+        form.Button16.PerformClick()
+        AssertLargePlayerHas("\Resources\Minor\Hm.swf")
+    End Sub
+
+    ' The movie path starts at Application.StartupPath, which under the test runner is the runner's
+    ' folder; the file itself is checked beside the program's copy that the tests run.
+    Private Sub AssertLargePlayerHas(ByVal movie As String)
+        Assert.Equal(Application.StartupPath & movie, form.AxShockwaveFlash1.Movie)
+        Assert.True(System.IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & movie))
+        Assert.Null(form.AxShockwaveFlash2.Movie)
+    End Sub
 End Class
