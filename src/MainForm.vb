@@ -75,7 +75,7 @@ Public Class MainForm
     Private Sub AboutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
 
     End Sub
-    Private Sub FToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FToolStripMenuItem.Click
+    Private Sub FileToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles FileToolStripMenuItem1.Click
 
     End Sub
     Private Sub CloseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseToolStripMenuItem.Click
